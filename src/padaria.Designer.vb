@@ -70,6 +70,7 @@ Partial Class padaria
         '
         'Timer1
         '
+        Me.Timer1.Enabled = True
         '
         'padaria
         '

@@ -1,0 +1,2 @@
+Public Class Academia
+End Class
