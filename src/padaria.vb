@@ -30,7 +30,7 @@ Public Class padaria
 
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles btnemprego.Click
+    Private Sub btnemprego_Click(sender As Object, e As EventArgs) Handles btnemprego.Click
         ' trabalho, not profissao, is what the other handlers compare, and the comparison is
         ' case-sensitive.
         If Inteligencia >= 5 Then
