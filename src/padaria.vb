@@ -5,15 +5,15 @@ Public Class padaria
             ' Any nonzero promopadaria means the 1R$ price, which also requires still being
             ' "entregador".
             If promopadaria = 0 Then
-                If Dinheiro >= 2 Then
-                    Dinheiro = Dinheiro - 2
+                If dinheiro >= 2 Then
+                    dinheiro = dinheiro - 2
                     Fome = Fome + 1
                     Button1.Text = "Comprar pão 2R$"
                 End If
             Else
                 If trabalho = "entregador" Then
-                    If Dinheiro >= 1 Then
-                        Dinheiro = Dinheiro - 1
+                    If dinheiro >= 1 Then
+                        dinheiro = dinheiro - 1
                         Fome = Fome + 1
                         Button1.Text = "Comprar pão 1R$"
 
@@ -33,7 +33,7 @@ Public Class padaria
     Private Sub btnemprego_Click(sender As Object, e As EventArgs) Handles btnemprego.Click
         ' trabalho, not profissao, is what the other handlers compare, and the comparison is
         ' case-sensitive.
-        If Inteligencia >= 5 Then
+        If inteligencia >= 5 Then
             MsgBox("Dono da padaria: Beleza, você é o nosso novo entregador")
             btnentrega.Show()
             btnemprego.Hide()
@@ -46,18 +46,18 @@ Public Class padaria
 
     Private Sub btnentrega_Click(sender As Object, e As EventArgs) Handles btnentrega.Click
         If trabalho = "entregador" Then
-            ' Pay is 2, or 3 after promotion; each paid delivery costs 1 Energia.
-            If Energia = 0 Then
+            ' Pay is 2, or 3 after promotion; each paid delivery costs 1 energia.
+            If energia = 0 Then
                 MsgBox("você está cansado demais")
             ElseIf promopadaria = -1 Then
-                Dinheiro = Dinheiro + 3
-                Energia = Energia - 1
+                dinheiro = dinheiro + 3
+                energia = energia - 1
             Else
-                Dinheiro = Dinheiro + 2
-                Energia = Energia - 1
+                dinheiro = dinheiro + 2
+                energia = energia - 1
             End If
             ' Runs even when the delivery was refused for tiredness.
-            If Inteligencia >= 10 Then
+            If inteligencia >= 10 Then
                 btnpromo.Show()
             End If
         Else
@@ -67,8 +67,8 @@ Public Class padaria
     End Sub
 
     Private Sub btnpromo_Click(sender As Object, e As EventArgs) Handles btnpromo.Click
-        ' Dinheiro is only checked here, never spent.
-        If Inteligencia >= 18 And Dinheiro >= 10 Then
+        ' dinheiro is only checked here, never spent.
+        If inteligencia >= 18 And dinheiro >= 10 Then
             MsgBox("Tá, você merece")
             promopadaria = -1
             btnpromo.Hide()
